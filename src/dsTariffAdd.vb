@@ -1,0 +1,2 @@
+Partial Class dsTariffAdd
+End Class
