@@ -14,7 +14,7 @@ Public Class frmTariffAdd
 
     Private Sub frmTariffAdd_Validated(sender As Object, e As EventArgs) Handles MyBase.Validated
         Me.bsTariff.EndEdit()
-        Me.TblTariffTableAdapter1.Update(Me.dsTariffAdd_1.tblTariff)
+        Me.TblTariffTableAdapter2.Update(Me.DsTariffAdd.tblTariff)
     End Sub
 
 
@@ -50,6 +50,13 @@ Public Class frmTariffAdd
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    'Delete Records: saved rows leave tblTariff at the next Save Record
+    Private Sub cmiDelete_Click(sender As Object, e As EventArgs) Handles cmiDelete.Click
+        For Each r As DataGridViewRow In DataGridView1.SelectedRows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow).ToList()
+            bsTariff.Remove(r.DataBoundItem)
+        Next
     End Sub
 
     'Paste Records 

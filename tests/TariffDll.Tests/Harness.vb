@@ -80,3 +80,16 @@ Public Module Harness
     End Sub
 
 End Module
+
+' Finds the forms' own controls and components, which TariffDll keeps Friend.
+Public Module Parts
+
+    Public Function Part(Of T)(owner As Object, name As String) As T
+        Return CType(owner.GetType().GetField("_" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(owner), T)
+    End Function
+
+    Public Sub Raise(target As Object, method As String, ParamArray args() As Object)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, args.Select(Function(a) a.GetType()).ToArray(), Nothing).Invoke(target, args)
+    End Sub
+
+End Module
