@@ -205,7 +205,7 @@ Public Class SqlServerStandIn
         w.Write(count)
     End Sub
 
-    Private Sub WriteError(w As BinaryWriter, message As String)
+    Private Shared Sub WriteError(w As BinaryWriter, message As String)
         w.Write(CByte(&HAA))
         Dim t As New BinaryWriter(New MemoryStream())
         t.Write(50000)

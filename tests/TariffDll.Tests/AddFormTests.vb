@@ -4,10 +4,10 @@ Public Class AddFormTests
 
     Private Const Disciplines As String = "INSERT INTO lstHCPTypes (Des1, tDes2, tDescriptor, tPickList) VALUES ('014', 'GP', 'HCP', '014 - GP'), ('054', 'Dentist', 'HCP', '054 - Dentist')"
 
-    Private Shared Function Open(Optional code As String = "T100") As frmTariffAdd
+    Private Shared Function Open() As frmTariffAdd
         Dim f As New frmTariffAdd()
         f.Show()
-        Part(Of TextBox)(f, "TextBox1").Text = code
+        Part(Of TextBox)(f, "TextBox1").Text = "T100"
         Part(Of TextBox)(f, "TextBox2").Text = "Consultation"
         Part(Of TextBox)(f, "TextBox3").Text = "001"
         Part(Of ComboBox)(f, "ComboBox1").SelectedIndex = 0
