@@ -4,7 +4,8 @@ Public Class AddFormTests
 
     Private Const Disciplines As String = "INSERT INTO lstHCPTypes (Des1, tDes2, tDescriptor, tPickList) VALUES ('014', 'GP', 'HCP', '014 - GP'), ('054', 'Dentist', 'HCP', '054 - Dentist')"
 
-    Private Shared Function Open() As frmTariffAdd
+    ' Opens the screen, fills the header fields and enters the grid, which adds the first row.
+    Private Shared Function Open(Optional enterGrid As Boolean = True) As frmTariffAdd
         Dim f As New frmTariffAdd()
         f.Show()
         Part(Of TextBox)(f, "TextBox1").Text = "T100"
@@ -12,6 +13,7 @@ Public Class AddFormTests
         Part(Of TextBox)(f, "TextBox3").Text = "001"
         Part(Of ComboBox)(f, "ComboBox1").SelectedIndex = 0
         Application.DoEvents()
+        If enterGrid Then Grid(f).Focus()
         Return f
     End Function
 
@@ -19,35 +21,162 @@ Public Class AddFormTests
         Return Part(Of DataGridView)(f, "DataGridView1")
     End Function
 
+    Private Shared Sub Click(f As frmTariffAdd, item As String)
+        Part(Of ToolStripItem)(f, item).PerformClick()
+    End Sub
+
+    ' Types a value into every empty cell of the current row, as a user completing it.
+    Private Shared Sub Complete(f As frmTariffAdd)
+        Dim row As DataGridViewRow = Grid(f).CurrentRow
+        Dim table As DataTable = DirectCast(row.DataBoundItem, DataRowView).Row.Table
+        For Each cell As DataGridViewCell In row.Cells
+            If Len(cell.Value.ToString()) = 0 Then
+                Dim type As Type = table.Columns(cell.OwningColumn.DataPropertyName).DataType
+                cell.Value = If(type Is GetType(String), CObj("Y"), If(type Is GetType(Date), CObj(#2024-12-31#), CObj(1)))
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Header(row As DataGridViewRow) As String
+        Return String.Join("|", {"dgv_Tariff", "dgv_Scheme", "dgv_TariffDescription", "dgv_Dicipline"}.Select(Function(c) row.Cells(c).Value.ToString()))
+    End Function
+
+    Private Shared Function SavedCodes() As String()
+        Return Harness.Query("RENVATRO", "SELECT tTariffCode, tSchemeCode FROM tblTariff ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString() & "/" & r(1).ToString()).ToArray()
+    End Function
+
     <Fact>
     Public Sub OpeningFillsTheDiciplineList()
         Harness.Reset(renvatro:=Disciplines)
         Harness.OnUi(Sub()
-                         Dim combo As ComboBox = Part(Of ComboBox)(Open(), "ComboBox1")
+                         Dim combo As ComboBox = Part(Of ComboBox)(Open(False), "ComboBox1")
                          Assert.Equal(2, combo.Items.Count)
                      End Sub)
     End Sub
 
-    Private Shared Function SavedCodes() As String()
-        Return Harness.Query("RENVATRO", "SELECT tTariffCode FROM tblTariff ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
-    End Function
+    <Fact>
+    Public Sub EnteringTheGridAndAddAnotherAddRowsPrefilledFromTheHeader()
+        Harness.Reset(renvatro:=Disciplines)
+        Harness.OnUi(Sub()
+                         Dim f As frmTariffAdd = Open()
+                         Assert.Equal(0, Grid(f).CurrentRow.Index)
+                         Click(f, "ts_AddNew")
+                         Assert.Equal(1, Grid(f).CurrentRow.Index)
+                         For Each row As DataGridViewRow In Grid(f).Rows.Cast(Of DataGridViewRow).Take(2)
+                             Assert.Equal("T100|001|Consultation|014", Header(row))
+                             Assert.Equal(Part(Of DateTimePicker)(f, "DateTimePicker1").Value, row.Cells("dgv_StartDate").Value)
+                         Next
+                     End Sub)
+    End Sub
 
     <Fact>
-    Public Sub ARowLeftWithEmptyCellsIsMarkedAndBlocksSave()
+    Public Sub ARowLeftWithEmptyCellsIsMarkedAndBlocksAddAnotherAndSave()
         Harness.Reset(renvatro:=Disciplines)
         Dim messages As New List(Of String)
         Dim errorText As String = Nothing
+        Dim newLine As String = Nothing
         Harness.OnUi(Sub()
                          Dim f As frmTariffAdd = Open()
+                         ' The grid's new-row line adds a prefilled row too; leaving row 0 for it marks row 0.
+                         Grid(f).CurrentCell = Grid(f)(1, Grid(f).NewRowIndex)
+                         newLine = Header(Grid(f).CurrentRow)
                          Grid(f).CurrentCell = Grid(f)(1, 0)
-                         Raise(Grid(f), "OnRowValidating", New DataGridViewCellCancelEventArgs(1, Grid(f).CurrentRow.Index))
                          errorText = Grid(f).CurrentRow.ErrorText
-                         Part(Of ToolStripButton)(f, "ts_AddNew").PerformClick()
-                         Part(Of ToolStripButton)(f, "ts_Save").PerformClick()
+                         Click(f, "ts_AddNew")
+                         Click(f, "ts_Save")
                      End Sub, messages)
+        Assert.Equal("T100|001|Consultation|014", newLine)
         Assert.Matches("^This row contains \d+ errors\.$", errorText)
         Assert.Equal({"The current row has errors which must be fixed before a new row can be added", "Record has errors - Can not be saved at this time"}, messages)
         Assert.Empty(SavedCodes())
+    End Sub
+
+    <Fact>
+    Public Sub SaveRecordWritesCompleteRows()
+        Harness.Reset(renvatro:=Disciplines)
+        Dim messages As New List(Of String)
+        Harness.OnUi(Sub()
+                         Dim f As frmTariffAdd = Open()
+                         Complete(f)
+                         Click(f, "ts_Save")
+                     End Sub, messages)
+        Assert.Equal({"Record/s added"}, messages)
+        Assert.Equal({"T100/001"}, SavedCodes())
+    End Sub
+
+    <Fact>
+    Public Sub ValidatingTheFormSavesThePendingRows()
+        Harness.Reset(renvatro:=Disciplines)
+        Harness.OnUi(Sub()
+                         Dim f As frmTariffAdd = Open()
+                         Complete(f)
+                         Raise(f, "OnValidated", EventArgs.Empty)
+                     End Sub)
+        Assert.Equal({"T100/001"}, SavedCodes())
+    End Sub
+
+    <Fact>
+    Public Sub DeleteDropsUnsavedRowsAndSavedRowsLeaveTblTariffAtSave()
+        Harness.Reset(renvatro:=Disciplines)
+        Dim saved As String() = Nothing
+        Dim left As Integer
+        Harness.OnUi(Sub()
+                         Dim f As frmTariffAdd = Open()
+                         Complete(f)
+                         Click(f, "ts_Save")
+                         saved = SavedCodes()
+                         Click(f, "ts_AddNew")
+                         Grid(f).Rows(0).Selected = True
+                         Grid(f).Rows(1).Selected = True
+                         Click(f, "cmiDelete")
+                         left = Part(Of BindingSource)(f, "bsTariff").Count
+                         Click(f, "ts_Save")
+                     End Sub, New List(Of String))
+        Assert.Equal({"T100/001"}, saved)
+        Assert.Equal(0, left)
+        Assert.Empty(SavedCodes())
+    End Sub
+
+    <Fact>
+    Public Sub CopyPutsTheSelectedRowOnTheClipboard()
+        Harness.Reset(renvatro:=Disciplines)
+        Dim copied As String = Nothing
+        Harness.OnUi(Sub()
+                         Dim f As frmTariffAdd = Open()
+                         Grid(f).Rows(0).Selected = True
+                         Click(f, "cmiCopy")
+                         copied = Clipboard.GetText()
+                     End Sub)
+        Assert.Contains("001" & vbTab & "T100" & vbTab & "Consultation", copied)
+    End Sub
+
+    ' Pastes the text at the given cell of a two-row grid and returns the named cells of both rows.
+    Private Shared Function Paste(text As String, column As Integer, cells As String()) As String()
+        Dim result As String() = Nothing
+        Harness.Reset(renvatro:=Disciplines)
+        Harness.OnUi(Sub()
+                         Dim f As frmTariffAdd = Open()
+                         Click(f, "ts_AddNew")
+                         Clipboard.SetText(text)
+                         Grid(f).CurrentCell = Grid(f)(column, 0)
+                         Click(f, "cmiPaste")
+                         result = Grid(f).Rows.Cast(Of DataGridViewRow).Take(2).Select(Function(r) String.Join("|", cells.Select(Function(c) r.Cells(c).Value.ToString()))).ToArray()
+                     End Sub)
+        Return result
+    End Function
+
+    <Fact>
+    Public Sub PasteWritesRowsFromTheSelectedCellSkippingTheTariffCode()
+        Dim rows As String() = Paste("002" & vbTab & "X1" & vbTab & "First" & Environment.NewLine & "003" & vbTab & "X2" & vbTab & "Second", 1, {"dgv_Scheme", "dgv_Tariff", "dgv_TariffDescription"})
+        Assert.Equal({"002|T100|First", "003|T100|Second"}, rows)
+    End Sub
+
+    <Fact>
+    Public Sub PastePassesOverHiddenColumnsAndDropsFieldsPastTheLastColumn()
+        Dim rows As String() = Paste("5" & vbTab & "A" & vbTab & "B", 10, {"DataGridViewTextBoxColumn5", "DataGridViewTextBoxColumn6", "DataGridViewTextBoxColumn9", "DataGridViewTextBoxColumn10"})
+        Assert.Equal("5||A|B", rows(0))
+        rows = Paste("7" & vbTab & "8", 29, {"DataGridViewTextBoxColumn22", "DataGridViewTextBoxColumn23"})
+        Assert.Equal("|7", rows(0))
     End Sub
 
 End Class

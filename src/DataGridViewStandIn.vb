@@ -1,0 +1,32 @@
+' Stand-in for two members of DataGridView that fail under Mono, for a grid bound to a data source.
+' RowValidating: Mono never raises it; here the row that the user leaves for another row is validated
+' first, as under .NET (a move that follows the data source's position, such as after AddNew, does not).
+' The new-row line: Mono swaps it for an added item in a way that loses the item or the current cell,
+' and it takes the data source's move to a just-added item for the user entering that line. Here the
+' user entering the line adds an item through the data source, moves to it and raises UserAddedRow,
+' and a move to an item that the grid does not show yet is left to the grid's own update.
+Public Class DataGridViewStandIn
+    Inherits DataGridView
+
+    Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+        Dim data As BindingManagerBase = If(DataSource Is Nothing OrElse BindingContext Is Nothing, Nothing, BindingContext(DataSource, DataMember))
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso data IsNot Nothing AndAlso rowIndex >= 0 Then
+            If CurrentCell IsNot Nothing AndAlso rowIndex <> CurrentCell.RowIndex AndAlso data.Position = CurrentCell.RowIndex Then
+                Dim e As New DataGridViewCellCancelEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex)
+                OnRowValidating(e)
+                If e.Cancel Then Return False
+            End If
+            If rowIndex = NewRowIndex Then
+                If data.Count > rowIndex Then Return False
+                data.AddNew()
+                Dim key As Object = GetType(DataGridView).GetField("UserAddedRowEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+                Dim handler As DataGridViewRowEventHandler = CType(Events(key), DataGridViewRowEventHandler)
+                If handler IsNot Nothing Then handler(Me, New DataGridViewRowEventArgs(CurrentRow))
+                Return False
+            End If
+        End If
+        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+    End Function
+
+
+End Class
