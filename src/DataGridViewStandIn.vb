@@ -28,5 +28,4 @@ Public Class DataGridViewStandIn
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
     End Function
 
-
 End Class
