@@ -1,10 +1,12 @@
-' Stand-in for two members of DataGridView that fail under Mono, for a grid bound to a data source.
+' Stand-in for three members of DataGridView that fail under Mono, for a grid bound to a data source.
 ' RowValidating: Mono never raises it; here the row that the user leaves for another row is validated
 ' first, as under .NET (a move that follows the data source's position, such as after AddNew, does not).
 ' The new-row line: Mono swaps it for an added item in a way that loses the item or the current cell,
 ' and it takes the data source's move to a just-added item for the user entering that line. Here the
 ' user entering the line adds an item through the data source, moves to it and raises UserAddedRow,
 ' and a move to an item that the grid does not show yet is left to the grid's own update.
+' Enter: Mono raises it again when the grid's own editing control takes the focus for a cell edit;
+' that one is not passed on, as under .NET.
 Public Class DataGridViewStandIn
     Inherits DataGridView
 
@@ -27,5 +29,10 @@ Public Class DataGridViewStandIn
         End If
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
     End Function
+
+    Protected Overrides Sub OnEnter(e As EventArgs)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso IsCurrentCellInEditMode Then Return
+        MyBase.OnEnter(e)
+    End Sub
 
 End Class
