@@ -7,6 +7,9 @@
 ' and a move to an item that the grid does not show yet is left to the grid's own update.
 ' Enter: Mono raises it again when the grid's own editing control takes the focus for a cell edit;
 ' that one is not passed on, as under .NET.
+' A cell's Value on the new-row line: Mono writes it into the line's item, which the line does not have,
+' and throws; here text box columns get DataGridViewTextBoxCellStandIn, which leaves the value out of the
+' data source, as .NET does.
 Public Class DataGridViewStandIn
     Inherits DataGridView
 
@@ -30,9 +33,24 @@ Public Class DataGridViewStandIn
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
     End Function
 
+    Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso TypeOf e.Column.CellTemplate Is DataGridViewTextBoxCell Then e.Column.CellTemplate = New DataGridViewTextBoxCellStandIn()
+        MyBase.OnColumnAdded(e)
+    End Sub
+
     Protected Overrides Sub OnEnter(e As EventArgs)
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso IsCurrentCellInEditMode Then Return
         MyBase.OnEnter(e)
     End Sub
+
+End Class
+
+Public Class DataGridViewTextBoxCellStandIn
+    Inherits DataGridViewTextBoxCell
+
+    Protected Overrides Function SetValue(rowIndex As Integer, value As Object) As Boolean
+        If OwningRow IsNot Nothing AndAlso OwningRow.IsNewRow AndAlso OwningRow.DataBoundItem Is Nothing AndAlso DataGridView.DataSource IsNot Nothing Then Return False
+        Return MyBase.SetValue(rowIndex, value)
+    End Function
 
 End Class

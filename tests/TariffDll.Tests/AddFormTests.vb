@@ -150,7 +150,7 @@ Public Class AddFormTests
         Assert.Contains("001" & vbTab & "T100" & vbTab & "Consultation", copied)
     End Sub
 
-    ' Pastes the text at the given cell of a two-row grid and returns the named cells of both rows.
+    ' Pastes the text at the given cell of a two-row grid and returns the named cells of its item rows.
     Private Shared Function Paste(text As String, column As Integer, cells As String()) As String()
         Dim result As String() = Nothing
         Harness.Reset(renvatro:=Disciplines)
@@ -160,14 +160,14 @@ Public Class AddFormTests
                          Clipboard.SetText(text)
                          Grid(f).CurrentCell = Grid(f)(column, 0)
                          Click(f, "cmiPaste")
-                         result = Grid(f).Rows.Cast(Of DataGridViewRow).Take(2).Select(Function(r) String.Join("|", cells.Select(Function(c) r.Cells(c).Value.ToString()))).ToArray()
+                         result = Grid(f).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join("|", cells.Select(Function(c) r.Cells(c).Value.ToString()))).ToArray()
                      End Sub)
         Return result
     End Function
 
     <Fact>
-    Public Sub PasteWritesRowsFromTheSelectedCellSkippingTheTariffCode()
-        Dim rows As String() = Paste("002" & vbTab & "X1" & vbTab & "First" & Environment.NewLine & "003" & vbTab & "X2" & vbTab & "Second", 1, {"dgv_Scheme", "dgv_Tariff", "dgv_TariffDescription"})
+    Public Sub PasteWritesRowsFromTheSelectedCellSkippingTheTariffCodeAndDropsLinesPastTheLastRow()
+        Dim rows As String() = Paste("002" & vbTab & "X1" & vbTab & "First" & Environment.NewLine & "003" & vbTab & "X2" & vbTab & "Second" & Environment.NewLine & "004" & vbTab & "X3" & vbTab & "Third", 1, {"dgv_Scheme", "dgv_Tariff", "dgv_TariffDescription"})
         Assert.Equal({"002|T100|First", "003|T100|Second"}, rows)
     End Sub
 
