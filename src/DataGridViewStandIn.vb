@@ -5,8 +5,8 @@
 ' and it takes the data source's move to a just-added item for the user entering that line. Here the
 ' user entering the line adds an item through the data source, moves to it and raises UserAddedRow,
 ' and a move to an item that the grid does not show yet is left to the grid's own update.
-' Enter: Mono raises it again when the grid's own editing control takes the focus for a cell edit;
-' that one is not passed on, as under .NET.
+' Enter: Mono raises it again when the focus moves between the grid and its own editing control, as a
+' cell edit begins or ends; only the Enter that follows a Leave is passed on, as under .NET.
 ' A cell's Value on the new-row line: Mono writes it into the line's item, which the line does not have,
 ' and throws; here text box columns get DataGridViewTextBoxCellStandIn, which leaves the value out of the
 ' data source, as .NET does.
@@ -38,9 +38,17 @@ Public Class DataGridViewStandIn
         MyBase.OnColumnAdded(e)
     End Sub
 
+    Private entered As Boolean
+
     Protected Overrides Sub OnEnter(e As EventArgs)
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso IsCurrentCellInEditMode Then Return
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso entered Then Return
+        entered = True
         MyBase.OnEnter(e)
+    End Sub
+
+    Protected Overrides Sub OnLeave(e As EventArgs)
+        entered = False
+        MyBase.OnLeave(e)
     End Sub
 
 End Class

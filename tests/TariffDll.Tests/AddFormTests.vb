@@ -98,10 +98,16 @@ Public Class AddFormTests
         Harness.OnUi(Sub()
                          Dim f As frmTariffAdd = Open()
                          Complete(f)
+                         ' The units are typed into the cell, whose edit ends when another cell is chosen.
+                         Grid(f).CurrentCell = Grid(f)("DataGridViewTextBoxColumn2", 0)
+                         Grid(f).BeginEdit(True)
+                         Grid(f).EditingControl.Text = "5"
+                         Grid(f).CurrentCell = Grid(f)("dgv_Scheme", 0)
                          Click(f, "ts_Save")
                      End Sub, messages)
         Assert.Equal({"Record/s added"}, messages)
         Assert.Equal({"T100/001"}, SavedCodes())
+        Assert.Equal(5D, CDec(Harness.Query("RENVATRO", "SELECT nTariffUnit FROM tblTariff").Rows(0)(0)))
     End Sub
 
     <Fact>
