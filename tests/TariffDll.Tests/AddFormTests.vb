@@ -25,12 +25,12 @@ Public Class AddFormTests
         Part(Of ToolStripItem)(f, item).PerformClick()
     End Sub
 
-    ' Types a value into every empty cell of the current row, as a user completing it.
+    ' Types a value into every empty visible cell of the current row, as a user completing it.
     Private Shared Sub Complete(f As frmTariffAdd)
         Dim row As DataGridViewRow = Grid(f).CurrentRow
         Dim table As DataTable = DirectCast(row.DataBoundItem, DataRowView).Row.Table
         For Each cell As DataGridViewCell In row.Cells
-            If Len(cell.Value.ToString()) = 0 Then
+            If cell.Visible AndAlso Len(cell.Value.ToString()) = 0 Then
                 Dim type As Type = table.Columns(cell.OwningColumn.DataPropertyName).DataType
                 cell.Value = If(type Is GetType(String), CObj("Y"), If(type Is GetType(Date), CObj(#2024-12-31#), CObj(1)))
             End If
@@ -98,16 +98,16 @@ Public Class AddFormTests
         Harness.OnUi(Sub()
                          Dim f As frmTariffAdd = Open()
                          Complete(f)
-                         ' The units are typed into the cell, whose edit ends when another cell is chosen.
+                         ' The units are typed into the cell, which is still in edit when Save Record is clicked.
                          Grid(f).CurrentCell = Grid(f)("DataGridViewTextBoxColumn2", 0)
                          Grid(f).BeginEdit(True)
                          Grid(f).EditingControl.Text = "5"
-                         Grid(f).CurrentCell = Grid(f)("dgv_Scheme", 0)
                          Click(f, "ts_Save")
                      End Sub, messages)
         Assert.Equal({"Record/s added"}, messages)
         Assert.Equal({"T100/001"}, SavedCodes())
-        Assert.Equal(5D, CDec(Harness.Query("RENVATRO", "SELECT nTariffUnit FROM tblTariff").Rows(0)(0)))
+        ' The row check sets the hidden amounts to 0.
+        Assert.Equal({5D, 0D}, Harness.Query("RENVATRO", "SELECT nTariffUnit, nSADAAmt FROM tblTariff").Rows(0).ItemArray.Select(Function(v) CDec(v)))
     End Sub
 
     <Fact>
