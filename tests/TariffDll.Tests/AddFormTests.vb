@@ -98,16 +98,18 @@ Public Class AddFormTests
         Harness.OnUi(Sub()
                          Dim f As frmTariffAdd = Open()
                          Complete(f)
+                         Click(f, "ts_AddNew")
+                         Complete(f)
                          ' The units are typed into the cell, which is still in edit when Save Record is clicked.
-                         Grid(f).CurrentCell = Grid(f)("DataGridViewTextBoxColumn2", 0)
+                         Grid(f).CurrentCell = Grid(f)("DataGridViewTextBoxColumn2", 1)
                          Grid(f).BeginEdit(True)
                          Grid(f).EditingControl.Text = "5"
                          Click(f, "ts_Save")
                      End Sub, messages)
         Assert.Equal({"Record/s added"}, messages)
-        Assert.Equal({"T100/001"}, SavedCodes())
+        Assert.Equal({"T100/001", "T100/001"}, SavedCodes())
         ' The row check sets the hidden amounts to 0.
-        Assert.Equal({5D, 0D}, Harness.Query("RENVATRO", "SELECT nTariffUnit, nSADAAmt FROM tblTariff").Rows(0).ItemArray.Select(Function(v) CDec(v)))
+        Assert.Equal({5D, 0D}, Harness.Query("RENVATRO", "SELECT nTariffUnit, nSADAAmt FROM tblTariff ORDER BY id").Rows(1).ItemArray.Select(Function(v) CDec(v)))
     End Sub
 
     <Fact>
