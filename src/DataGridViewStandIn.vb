@@ -1,4 +1,4 @@
-' Stand-in for three members of DataGridView that fail under Mono, for a grid bound to a data source.
+' Stand-in for four members of DataGridView that fail under Mono, for a grid bound to a data source.
 ' RowValidating: Mono never raises it; here the row that the user leaves for another row is validated
 ' first, as under .NET (a move that follows the data source's position, such as after AddNew, does not).
 ' The new-row line: Mono swaps it for an added item in a way that loses the item or the current cell,
