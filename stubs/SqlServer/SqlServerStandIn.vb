@@ -26,10 +26,6 @@ Public Class SqlServerStandIn
         Return CType(listener.LocalEndpoint, IPEndPoint).Port
     End Function
 
-    Public Sub [Stop]()
-        listener.Stop()
-    End Sub
-
     ' Runs a T-SQL script into a catalog; a line GO splits batches.
     Public Sub RunScript(catalog As String, script As String)
         Using con As SqliteConnection = Open(catalog)
