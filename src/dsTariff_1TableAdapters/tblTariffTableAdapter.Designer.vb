@@ -146,7 +146,7 @@ Namespace dsTariff_1TableAdapters
                 "ne, @nTariffNHRPLAmt, @nSADAAmt, @nCOIIDamt, @nNVAamt, @fUnits, @fMOD, @fHOSP, @"& _ 
                 "fTooth, @fGender, @fAge, @fPAY, @fSensitive, @fCharge, @fk_id_Rule, @fk_itterati"& _ 
                 "on, @fk_id_Drule, @fk_Ditteration, @fk_id_Hrule, @fk_hitteration, @nTariffUnit, "& _ 
-                "@fMeds, @tSchemeCode);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, tTariffCode, tTariffDesc, nTariffUnit, dActiveDate, dInActiveDate, tT"& _ 
+                "@fMeds, @tSchemeCode);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, tTariffCode, tTariffDesc, dActiveDate, dInActiveDate, tT"& _ 
                 "ariffFeeStructure, tTafiffPriceStructure, FK_id_Dicipline, nTariffNHRPLAmt, nSAD"& _ 
                 "AAmt, nCOIIDamt, nNVAamt, fUnits, fMOD, fHOSP, fTooth, fGender, fAge, fPAY, fSen"& _ 
                 "sitive, fCharge, fk_id_Rule, fk_itteration, fk_id_Drule, fk_Ditteration, fk_id_H"& _ 
@@ -194,7 +194,7 @@ Namespace dsTariff_1TableAdapters
                 "fCharge, [fk_id_Rule] = @fk_id_Rule, [fk_itteration] = @fk_itteration, [fk_id_Dr"& _ 
                 "ule] = @fk_id_Drule, [fk_Ditteration] = @fk_Ditteration, [fk_id_Hrule] = @fk_id_"& _ 
                 "Hrule, [fk_hitteration] = @fk_hitteration, [nTariffUnit] = @nTariffUnit, [fMeds]"& _ 
-                " = @fMeds, [tSchemeCode] = @tSchemeCode WHERE ([id] = @Original_id);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, tTariffCode, tTariffDesc, nTariffUnit, dActiveDate, dInActiveDate, tT"& _ 
+                " = @fMeds, [tSchemeCode] = @tSchemeCode WHERE ([id] = @Original_id);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, tTariffCode, tTariffDesc, dActiveDate, dInActiveDate, tT"& _ 
                 "ariffFeeStructure, tTafiffPriceStructure, FK_id_Dicipline, nTariffNHRPLAmt, nSAD"& _ 
                 "AAmt, nCOIIDamt, nNVAamt, fUnits, fMOD, fHOSP, fTooth, fGender, fAge, fPAY, fSen"& _ 
                 "sitive, fCharge, fk_id_Rule, fk_itteration, fk_id_Drule, fk_Ditteration, fk_id_H"& _ 
@@ -246,7 +246,7 @@ Namespace dsTariff_1TableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT id, tTariffCode, tTariffDesc, nTariffUnit, dActiveDate, dInActiveDate, tT"& _ 
+            Me._commandCollection(0).CommandText = "SELECT id, tTariffCode, tTariffDesc, dActiveDate, dInActiveDate, tT"& _ 
                 "ariffFeeStructure, tTafiffPriceStructure, FK_id_Dicipline, nTariffNHRPLAmt, nSAD"& _ 
                 "AAmt, nCOIIDamt, nNVAamt, fUnits, fMOD, fHOSP, fTooth, fGender, fAge, fPAY, fSen"& _ 
                 "sitive, fCharge, fk_id_Rule, fk_itteration, fk_id_Drule, fk_Ditteration, fk_id_H"& _ 

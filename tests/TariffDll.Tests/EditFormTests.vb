@@ -2,7 +2,8 @@ Imports TariffDll
 
 Public Class EditFormTests
 
-    Private Const Tariff As String = "INSERT INTO tblTariff (tTariffCode, tTariffDesc, dActiveDate, tSchemeCode, fCharge) VALUES ('T100', 'Consultation', '2024-01-01 00:00:00', '001', 'Y'), ('T100', 'Old', '2023-01-01 00:00:00', '001', 'N')"
+    ' 12.5 units: five characters as text, more than the dataset's string unit column holds.
+    Private Const Tariff As String = "INSERT INTO tblTariff (tTariffCode, tTariffDesc, nTariffUnit, dActiveDate, tSchemeCode, fCharge) VALUES ('T100', 'Consultation', 12.5, '2024-01-01 00:00:00', '001', 'Y'), ('T100', 'Old', 3, '2023-01-01 00:00:00', '001', 'N')"
 
     ' Opens the dialog as a caller does, types into the description box and presses a button.
     Private Shared Function Edit(startDate As String, description As String, button As String, messages As List(Of String), ByRef shown As String, Optional field As String = "TextBox2") As DialogResult
@@ -30,10 +31,13 @@ Public Class EditFormTests
     <Fact>
     Public Sub OkSavesTheEditedTariff()
         Harness.Reset(renvatro:=Tariff)
+        Dim messages As New List(Of String)
         Dim shown As String = Nothing
-        Assert.Equal(DialogResult.OK, Edit("2024-01-01", "Follow-up", "OK_Button", Nothing, shown))
+        Assert.Equal(DialogResult.OK, Edit("2024-01-01", "Follow-up", "OK_Button", messages, shown))
+        Assert.Empty(messages)
         Assert.Equal("Consultation", shown)
         Assert.Equal("Follow-up", SavedDescription())
+        Assert.Equal(12.5D, CDec(Harness.Query("RENVATRO", "SELECT nTariffUnit FROM tblTariff WHERE dActiveDate = '2024-01-01 00:00:00'").Rows(0)(0)))
     End Sub
 
     <Fact>
