@@ -25,7 +25,7 @@ Partial Class frmTariffGroup
         Me.components = New System.ComponentModel.Container()
         Me.DsTariff_11 = New TariffDll.dsTariff_1()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
-        Me.TblTariffGroupBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblTariffGroupBindingSource = New TariffDll.BindingSourceStandIn(Me.components)
         Me.TblTariffGroupTableAdapter = New TariffDll.dsTariff_1TableAdapters.tblTariffGroupTableAdapter()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()

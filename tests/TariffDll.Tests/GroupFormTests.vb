@@ -9,14 +9,13 @@ Public Class GroupFormTests
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
     End Function
 
-    ' Types a value into a cell of the first row, then moves to the next row.
-    Private Shared Sub EditAndLeave(grid As DataGridView, column As Integer, value As String)
-        grid.CurrentCell = grid(column, 0)
+    ' Clicks a cell of the given row, types a value into it, then clicks the cell of the next row.
+    Private Shared Sub EditAndLeave(grid As DataGridView, row As Integer, column As Integer, value As String)
+        ClickCell(grid, column, row)
         grid.BeginEdit(True)
         grid.EditingControl.Text = value
         grid.NotifyCurrentCellDirty(True)
-        grid.CurrentCell = grid(column, 1)
-        Application.DoEvents()
+        ClickCell(grid, column, row + 1)
     End Sub
 
     <Fact>
@@ -32,15 +31,18 @@ Public Class GroupFormTests
     <Fact>
     Public Sub AChangedRowIsSavedToEmedWhenLeft()
         Harness.Reset(emed:=Groups)
-        Dim status As String = Nothing
+        Dim status As New List(Of String)
         Harness.OnUi(Sub()
                          Dim f As New frmTariffGroup()
                          f.Show()
-                         EditAndLeave(Part(Of DataGridView)(f, "DataGridView1"), 3, "BASIC")
-                         status = Part(Of ToolStripStatusLabel)(f, "ToolStripStatusLabel1").Text
+                         ' The first row, then one that the grid did not start on.
+                         For Each value As String In {"BASIC", ""}
+                             EditAndLeave(Part(Of DataGridView)(f, "DataGridView1"), status.Count, 3, value)
+                             status.Add(Part(Of ToolStripStatusLabel)(f, "ToolStripStatusLabel1").Text)
+                         Next
                      End Sub)
-        Assert.Equal("Record T1 modified and saved", status)
-        Assert.Equal("BASIC", Harness.Query("EMED", "SELECT Type_Basic FROM tblTariffGroup WHERE tTariffCode = 'T1'").Rows(0)(0))
+        Assert.Equal({"Record T1 modified and saved", "Record T2 modified and saved"}, status)
+        Assert.Equal({"BASIC", "", "BASIC"}, Harness.Query("EMED", "SELECT Type_Basic FROM tblTariffGroup ORDER BY tTariffCode").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
     End Sub
 
     <Theory>
@@ -56,7 +58,7 @@ Public Class GroupFormTests
                          Dim f As New frmTariffGroup()
                          f.Show()
                          Dim grid As DataGridView = Part(Of DataGridView)(f, "DataGridView1")
-                         EditAndLeave(grid, 2, value)
+                         EditAndLeave(grid, 0, 2, value)
                          rowLeft = grid.CurrentCell.RowIndex = 1
                          status = Part(Of ToolStripStatusLabel)(f, "ToolStripStatusLabel1").Text
                      End Sub)

@@ -92,4 +92,14 @@ Public Module Parts
         target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, args.Select(Function(a) a.GetType()).ToArray(), Nothing).Invoke(target, args)
     End Sub
 
+    ' Presses and releases a mouse button on a cell of a grid (a row header for column -1), through
+    ' the grid's own mouse handling.
+    Public Sub ClickCell(grid As DataGridView, column As Integer, row As Integer, Optional button As MouseButtons = MouseButtons.Left)
+        Dim r As Rectangle = If(column < 0, grid.GetRowDisplayRectangle(row, False), grid.GetCellDisplayRectangle(column, row, False))
+        Dim e As New MouseEventArgs(button, 1, If(column < 0, r.X + grid.RowHeadersWidth \ 2, r.X + r.Width \ 2), r.Y + r.Height \ 2, 0)
+        Raise(grid, "OnMouseDown", e)
+        Raise(grid, "OnMouseUp", e)
+        Application.DoEvents()
+    End Sub
+
 End Module
