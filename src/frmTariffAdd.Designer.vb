@@ -37,7 +37,7 @@ Partial Class frmTariffAdd
         Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox1 = New TariffDll.ComboBoxStandIn()
         Me.LstHCPTypesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DataGridView1 = New TariffDll.DataGridViewStandIn()
         Me.cm_AddTariff = New System.Windows.Forms.ContextMenuStrip(Me.components)

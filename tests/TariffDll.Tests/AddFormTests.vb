@@ -4,14 +4,14 @@ Public Class AddFormTests
 
     Private Const Disciplines As String = "INSERT INTO lstHCPTypes (Des1, tDes2, tDescriptor, tPickList) VALUES ('014', 'GP', 'HCP', '014 - GP'), ('054', 'Dentist', 'HCP', '054 - Dentist')"
 
-    ' Opens the screen, fills the header fields and enters the grid, which adds the first row.
+    ' Opens the screen, fills the header fields but the discipline, which the list preselects, and
+    ' enters the grid, which adds the first row.
     Private Shared Function Open(Optional enterGrid As Boolean = True) As frmTariffAdd
         Dim f As New frmTariffAdd()
         f.Show()
         Part(Of TextBox)(f, "TextBox1").Text = "T100"
         Part(Of TextBox)(f, "TextBox2").Text = "Consultation"
         Part(Of TextBox)(f, "TextBox3").Text = "001"
-        Part(Of ComboBox)(f, "ComboBox1").SelectedIndex = 0
         Application.DoEvents()
         If enterGrid Then Grid(f).Focus()
         Return f
