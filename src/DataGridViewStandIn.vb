@@ -1,4 +1,4 @@
-' Stand-in for four members of DataGridView that fail under Mono, for a grid bound to a data source.
+' Stand-in for five members of DataGridView that fail under Mono, for a grid bound to a data source.
 ' RowValidating: Mono never raises it; here the row that the user leaves for another row is validated
 ' first, as under .NET (a move that follows the data source's position, such as after AddNew, does not).
 ' The new-row line: Mono swaps it for an added item in a way that loses the item or the current cell,
@@ -10,8 +10,15 @@
 ' A cell's Value on the new-row line: Mono writes it into the line's item, which the line does not have,
 ' and throws; here text box columns get DataGridViewTextBoxCellStandIn, which leaves the value out of the
 ' data source, as .NET does.
+' OnMouseDown: Mono takes a right button on the current cell for a click that begins its edit, whose
+' old text the next EndEdit writes back; under .NET the right button leaves the cells alone.
 Public Class DataGridViewStandIn
     Inherits DataGridView
+
+    Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.Button = MouseButtons.Right Then Return
+        MyBase.OnMouseDown(e)
+    End Sub
 
     Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
         Dim data As BindingManagerBase = If(DataSource Is Nothing OrElse BindingContext Is Nothing, Nothing, BindingContext(DataSource, DataMember))

@@ -158,7 +158,8 @@ Public Class AddFormTests
         Assert.Contains("001" & vbTab & "T100" & vbTab & "Consultation", copied)
     End Sub
 
-    ' Pastes the text at the given cell of a two-row grid and returns the named cells of its item rows.
+    ' Pastes the text at the given cell of a two-row grid, as a user does: the cell is made current,
+    ' then right-clicked for the menu's Paste. Returns the named cells of the grid's item rows.
     Private Shared Function Paste(text As String, column As Integer, cells As String()) As String()
         Dim result As String() = Nothing
         Harness.Reset(renvatro:=Disciplines)
@@ -167,6 +168,7 @@ Public Class AddFormTests
                          Click(f, "ts_AddNew")
                          Clipboard.SetText(text)
                          Grid(f).CurrentCell = Grid(f)(column, 0)
+                         ClickCell(Grid(f), column, 0, MouseButtons.Right)
                          Click(f, "cmiPaste")
                          result = Grid(f).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join("|", cells.Select(Function(c) r.Cells(c).Value.ToString()))).ToArray()
                      End Sub)
