@@ -4,7 +4,9 @@
 ' The new-row line: Mono swaps it for an added item in a way that loses the item or the current cell,
 ' and it takes the data source's move to a just-added item for the user entering that line. Here the
 ' user entering the line adds an item through the data source, moves to it and raises UserAddedRow,
-' and a move to an item that the grid does not show yet is left to the grid's own update.
+' and a move to an item that the grid does not show yet is left to the grid's own update. Mono also moves
+' onto the line when the last item is removed; here that move goes to the data source's position, as
+' under .NET, and adds no item.
 ' Enter: Mono raises it again when the focus moves between the grid and its own editing control, as a
 ' cell edit begins or ends; only the Enter that follows a Leave is passed on, as under .NET.
 ' A cell's Value on the new-row line: Mono writes it into the line's item, which the line does not have,
@@ -30,6 +32,7 @@ Public Class DataGridViewStandIn
             End If
             If rowIndex = NewRowIndex Then
                 If data.Count > rowIndex Then Return False
+                If data.Count < rowIndex Then Return MyBase.SetCurrentCellAddressCore(If(data.Position < 0, -1, columnIndex), data.Position, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
                 data.AddNew()
                 Dim key As Object = GetType(DataGridView).GetField("UserAddedRowEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
                 Dim handler As DataGridViewRowEventHandler = CType(Events(key), DataGridViewRowEventHandler)

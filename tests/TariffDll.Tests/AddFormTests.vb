@@ -134,14 +134,18 @@ Public Class AddFormTests
                          Click(f, "ts_Save")
                          saved = SavedCodes()
                          Click(f, "ts_AddNew")
-                         Grid(f).Rows(0).Selected = True
-                         Grid(f).Rows(1).Selected = True
+                         ' The current row, the last one, selected by its header.
+                         ClickCell(Grid(f), -1, 1)
                          Click(f, "cmiDelete")
                          left = Part(Of BindingSource)(f, "bsTariff").Count
+                         ClickCell(Grid(f), 3, 0)
+                         ClickCell(Grid(f), -1, 0)
+                         Click(f, "cmiDelete")
+                         left = left * 10 + Part(Of BindingSource)(f, "bsTariff").Count
                          Click(f, "ts_Save")
                      End Sub, New List(Of String))
         Assert.Equal({"T100/001"}, saved)
-        Assert.Equal(0, left)
+        Assert.Equal(10, left)
         Assert.Empty(SavedCodes())
     End Sub
 
