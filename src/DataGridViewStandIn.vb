@@ -1,4 +1,4 @@
-' Stand-in for five members of DataGridView that fail under Mono, for a grid bound to a data source.
+' Stand-in for six members of DataGridView that fail under Mono, for a grid bound to a data source.
 ' RowValidating: Mono never raises it; here the row that the user leaves for another row is validated
 ' first, as under .NET (a move that follows the data source's position, such as after AddNew, does not).
 ' The new-row line: Mono swaps it for an added item in a way that loses the item or the current cell,
@@ -14,6 +14,9 @@
 ' data source, as .NET does.
 ' OnMouseDown: Mono takes a right button on the current cell for a click that begins its edit, whose
 ' old text the next EndEdit writes back; under .NET the right button leaves the cells alone.
+' SetSelectedRowCore: the cells of a row selected by its header do not count as selected under Mono, so
+' Copy found nothing to copy; here they are selected with the row, as they count under .NET. And the
+' copied content leaves out the columns that are not visible, as under .NET (DataGridViewTextBoxCellStandIn).
 Public Class DataGridViewStandIn
     Inherits DataGridView
 
@@ -43,6 +46,15 @@ Public Class DataGridViewStandIn
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
     End Function
 
+    Protected Overrides Sub SetSelectedRowCore(rowIndex As Integer, selected As Boolean)
+        MyBase.SetSelectedRowCore(rowIndex, selected)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            For Each cell As DataGridViewCell In Rows(rowIndex).Cells
+                cell.Selected = selected
+            Next
+        End If
+    End Sub
+
     Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso TypeOf e.Column.CellTemplate Is DataGridViewTextBoxCell Then e.Column.CellTemplate = New DataGridViewTextBoxCellStandIn()
         MyBase.OnColumnAdded(e)
@@ -69,6 +81,11 @@ Public Class DataGridViewTextBoxCellStandIn
     Protected Overrides Function SetValue(rowIndex As Integer, value As Object) As Boolean
         If OwningRow IsNot Nothing AndAlso OwningRow.IsNewRow AndAlso OwningRow.DataBoundItem Is Nothing AndAlso DataGridView.DataSource IsNot Nothing Then Return False
         Return MyBase.SetValue(rowIndex, value)
+    End Function
+
+    Protected Overrides Function GetClipboardContent(rowIndex As Integer, firstCell As Boolean, lastCell As Boolean, inFirstRow As Boolean, inLastRow As Boolean, format As String) As Object
+        If Not OwningColumn.Visible Then Return ""
+        Return MyBase.GetClipboardContent(rowIndex, firstCell, lastCell, inFirstRow, inLastRow, format)
     End Function
 
 End Class

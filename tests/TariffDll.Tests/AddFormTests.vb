@@ -150,16 +150,45 @@ Public Class AddFormTests
     End Sub
 
     <Fact>
-    Public Sub CopyPutsTheSelectedRowOnTheClipboard()
+    Public Sub CopyPutsTheVisibleCellsOfARowSelectedByItsHeaderOnTheClipboard()
         Harness.Reset(renvatro:=Disciplines)
-        Dim copied As String = Nothing
+        Dim copied As String() = Nothing
+        Dim expected As String() = Nothing
         Harness.OnUi(Sub()
                          Dim f As frmTariffAdd = Open()
-                         Grid(f).Rows(0).Selected = True
+                         Grid(f)("DataGridViewTextBoxColumn2", 0).Value = 2
+                         Click(f, "ts_AddNew")
+                         ClickCell(Grid(f), -1, 0)
                          Click(f, "cmiCopy")
-                         copied = Clipboard.GetText()
+                         copied = Clipboard.GetText().Split(vbTab)
+                         ' The row header's empty text, then the visible cells only.
+                         expected = {""}.Concat(Grid(f).Rows(0).Cells.Cast(Of DataGridViewCell).Where(Function(c) c.Visible).Select(Function(c) CStr(c.FormattedValue))).ToArray()
                      End Sub)
-        Assert.Contains("001" & vbTab & "T100" & vbTab & "Consultation", copied)
+        Assert.Equal({"", "001", "T100", "Consultation", "2"}, copied.Take(5))
+        Assert.Equal(expected, copied)
+    End Sub
+
+    <Fact>
+    Public Sub CopiedCellsAcrossHiddenColumnsPasteIntoTheSameColumns()
+        Harness.Reset(renvatro:=Disciplines)
+        Dim pasted As Object() = Nothing
+        Harness.OnUi(Sub()
+                         Dim f As frmTariffAdd = Open()
+                         Grid(f)("DataGridViewTextBoxColumn5", 0).Value = 5
+                         Grid(f)("DataGridViewTextBoxColumn9", 0).Value = "Y"
+                         Click(f, "ts_AddNew")
+                         ' Amount to Unit Flag of the first row, with the hidden amounts between them. Copy
+                         ' copies only while a row is selected, so the grid's content is put on the clipboard
+                         ' as Copy puts it.
+                         Grid(f).CurrentCell = Grid(f)("DataGridViewTextBoxColumn5", 0)
+                         Grid(f)("DataGridViewTextBoxColumn9", 0).Selected = True
+                         Clipboard.SetDataObject(Grid(f).GetClipboardContent())
+                         Grid(f).CurrentCell = Grid(f)("DataGridViewTextBoxColumn5", 1)
+                         ClickCell(Grid(f), Grid(f).CurrentCell.ColumnIndex, 1, MouseButtons.Right)
+                         Click(f, "cmiPaste")
+                         pasted = {Grid(f)("DataGridViewTextBoxColumn5", 1).Value, Grid(f)("DataGridViewTextBoxColumn9", 1).Value}
+                     End Sub)
+        Assert.Equal({CObj(5D), "Y"}, pasted)
     End Sub
 
     ' Pastes the text at the given cell of a two-row grid, as a user does: the cell is made current,
