@@ -11,7 +11,8 @@
 ' cell edit begins or ends; only the Enter that follows a Leave is passed on, as under .NET.
 ' A cell's Value on the new-row line: Mono writes it into the line's item, which the line does not have,
 ' and throws; here text box columns get DataGridViewTextBoxCellStandIn, which leaves the value out of the
-' data source, as .NET does.
+' data source, as .NET does. A value that the data source refuses (Paste of text into a number column)
+' also throws under Mono and ended the program; that cell raises the grid's DataError, as .NET does.
 ' OnMouseDown: Mono takes a right button on the current cell for a click that begins its edit, whose
 ' old text the next EndEdit writes back; under .NET the right button leaves the cells alone.
 ' SetSelectedRowCore: the cells of a row selected by its header do not count as selected under Mono, so
@@ -80,7 +81,14 @@ Public Class DataGridViewTextBoxCellStandIn
 
     Protected Overrides Function SetValue(rowIndex As Integer, value As Object) As Boolean
         If OwningRow IsNot Nothing AndAlso OwningRow.IsNewRow AndAlso OwningRow.DataBoundItem Is Nothing AndAlso DataGridView.DataSource IsNot Nothing Then Return False
-        Return MyBase.SetValue(rowIndex, value)
+        Try
+            Return MyBase.SetValue(rowIndex, value)
+        Catch ex As Exception
+            Dim e As New DataGridViewDataErrorEventArgs(ex, ColumnIndex, rowIndex, DataGridViewDataErrorContexts.Commit)
+            GetType(DataGridView).GetMethod("OnDataError", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(DataGridView, {False, e})
+            If e.ThrowException Then Throw
+            Return False
+        End Try
     End Function
 
     Protected Overrides Function GetClipboardContent(rowIndex As Integer, firstCell As Boolean, lastCell As Boolean, inFirstRow As Boolean, inLastRow As Boolean, format As String) As Object

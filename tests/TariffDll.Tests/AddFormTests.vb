@@ -193,7 +193,7 @@ Public Class AddFormTests
 
     ' Pastes the text at the given cell of a two-row grid, as a user does: the cell is made current,
     ' then right-clicked for the menu's Paste. Returns the named cells of the grid's item rows.
-    Private Shared Function Paste(text As String, column As Integer, cells As String()) As String()
+    Private Shared Function Paste(text As String, column As Integer, cells As String(), Optional messages As List(Of String) = Nothing) As String()
         Dim result As String() = Nothing
         Harness.Reset(renvatro:=Disciplines)
         Harness.OnUi(Sub()
@@ -204,7 +204,7 @@ Public Class AddFormTests
                          ClickCell(Grid(f), column, 0, MouseButtons.Right)
                          Click(f, "cmiPaste")
                          result = Grid(f).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join("|", cells.Select(Function(c) r.Cells(c).Value.ToString()))).ToArray()
-                     End Sub)
+                     End Sub, messages)
         Return result
     End Function
 
@@ -220,6 +220,14 @@ Public Class AddFormTests
         Assert.Equal("5||A|B", rows(0))
         rows = Paste("7" & vbTab & "8", 29, {"DataGridViewTextBoxColumn22", "DataGridViewTextBoxColumn23"})
         Assert.Equal("|7", rows(0))
+    End Sub
+
+    <Fact>
+    Public Sub APastedFieldThatItsColumnRefusesIsReportedAndThePasteGoesOn()
+        Dim messages As New List(Of String)
+        Dim rows As String() = Paste("five" & vbTab & "A", 10, {"DataGridViewTextBoxColumn5", "DataGridViewTextBoxColumn9"}, messages)
+        Assert.Equal("|A", rows(0))
+        Assert.StartsWith("Ooops......  ", Assert.Single(messages))
     End Sub
 
 End Class
