@@ -127,7 +127,7 @@ Public Class AddFormTests
     Public Sub DeleteDropsUnsavedRowsAndSavedRowsLeaveTblTariffAtSave()
         Harness.Reset(renvatro:=Disciplines)
         Dim saved As String() = Nothing
-        Dim left As Integer
+        Dim left As New List(Of Integer)
         Harness.OnUi(Sub()
                          Dim f As frmTariffAdd = Open()
                          Complete(f)
@@ -137,15 +137,16 @@ Public Class AddFormTests
                          ' The current row, the last one, selected by its header.
                          ClickCell(Grid(f), -1, 1)
                          Click(f, "cmiDelete")
-                         left = Part(Of BindingSource)(f, "bsTariff").Count
+                         left.Add(Part(Of BindingSource)(f, "bsTariff").Count)
+                         ' A click on the remaining row, then its own deletion.
                          ClickCell(Grid(f), 3, 0)
                          ClickCell(Grid(f), -1, 0)
                          Click(f, "cmiDelete")
-                         left = left * 10 + Part(Of BindingSource)(f, "bsTariff").Count
+                         left.Add(Part(Of BindingSource)(f, "bsTariff").Count)
                          Click(f, "ts_Save")
                      End Sub, New List(Of String))
         Assert.Equal({"T100/001"}, saved)
-        Assert.Equal(10, left)
+        Assert.Equal({1, 0}, left)
         Assert.Empty(SavedCodes())
     End Sub
 
