@@ -28,7 +28,7 @@ Partial Class frmEditTariff_New
         Me.OK_Button = New System.Windows.Forms.Button()
         Me.Cancel_Button = New System.Windows.Forms.Button()
         Me.DsTariff_1 = New TariffDll.dsTariff_1()
-        Me.TblTariffBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TblTariffBindingSource = New TariffDll.BindingSourceStandIn(Me.components)
         Me.TblTariffTableAdapter = New TariffDll.dsTariff_1TableAdapters.tblTariffTableAdapter()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
