@@ -3,6 +3,7 @@
 Partial Class frmEditTariff_New
 
     Public Shadows Function Validate() As Boolean
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return MyBase.Validate()
         If Me.ActiveControl IsNot Nothing Then
             For Each b As Binding In Me.ActiveControl.DataBindings
                 b.WriteValue()
