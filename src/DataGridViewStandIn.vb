@@ -1,6 +1,7 @@
 ' Stand-in for six members of DataGridView that fail under Mono, for a grid bound to a data source.
 ' RowValidating: Mono never raises it; here the row that the user leaves for another row is validated
-' first, as under .NET (a move that follows the data source's position, such as after AddNew, does not).
+' first, as under .NET (a move that follows the data source's position, such as after AddNew, does not),
+' and so is the current row when the focus leaves the grid.
 ' The new-row line: Mono swaps it for an added item in a way that loses the item or the current cell,
 ' and it takes the data source's move to a just-added item for the user entering that line. Here the
 ' user entering the line adds an item through the data source, moves to it and raises UserAddedRow,
@@ -71,6 +72,8 @@ Public Class DataGridViewStandIn
 
     Protected Overrides Sub OnLeave(e As EventArgs)
         entered = False
+        Dim data As BindingManagerBase = If(DataSource Is Nothing OrElse BindingContext Is Nothing, Nothing, BindingContext(DataSource, DataMember))
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso data IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso data.Position = CurrentCell.RowIndex Then OnRowValidating(New DataGridViewCellCancelEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex))
         MyBase.OnLeave(e)
     End Sub
 

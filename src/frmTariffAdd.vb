@@ -25,7 +25,9 @@ Public Class frmTariffAdd
 
     'Assign  Tariff No to New Record
     Private Sub DataGridView1_Enter(sender As Object, e As EventArgs) Handles DataGridView1.Enter
-        ' Every time the grid gets focus, a new row is added and prefilled from the header fields.
+        ' Each time the grid gets focus, a new row is added and prefilled from the header fields,
+        ' unless the current row has errors, as for Add Another.
+        If DataGridView1.CurrentRow IsNot Nothing AndAlso DataGridView1.CurrentRow.ErrorText <> "" Then Exit Sub
         bsTariff.AddNew()
         DataGridView1.CurrentRow.Cells("dgv_Tariff").Value = TextBox1.Text
         DataGridView1.CurrentRow.Cells("dgv_Scheme").Value = TextBox3.Text
@@ -42,10 +44,8 @@ Public Class frmTariffAdd
             If DataGridView1.GetCellCount(DataGridViewElementStates.Selected) <= 0 Then
                 Return
             Else
-                For Each r As DataGridViewRow In DataGridView1.SelectedRows
-                    ' Each pass stores the same content, which is all selected cells.
-                    Clipboard.SetDataObject(DataGridView1.GetClipboardContent)
-                Next
+                ' All selected cells, whole rows or not.
+                Clipboard.SetDataObject(DataGridView1.GetClipboardContent)
             End If
         Catch ex As Exception
 
@@ -61,62 +61,61 @@ Public Class frmTariffAdd
 
     'Paste Records 
     Private Sub cmiPaste_Click(sender As Object, e As EventArgs) Handles cmiPaste.Click
-
-        Dim copiedtext As String = Clipboard.GetText()
-
-        ' A String argument is converted to its first character here, so rows split on the
-        ' carriage return alone and every row after the first keeps a leading line feed, which
-        ' TrimStart removes from the first pasted value.
-        Dim rows() As String = copiedtext.Split(Environment.NewLine)
-        Dim rowIndex As Integer = DataGridView1.SelectedCells(0).RowIndex
-        Dim colIndex As Integer = DataGridView1.SelectedCells(0).ColumnIndex
-
-        Dim columns() As String = Nothing
-        Dim vis As String = ""
-        Dim colnewIndex As Integer = 0
-
-        For r = 0 To rows.Length - 1
-            If rows(r) <> "" Then
-                columns = rows(r).Split(vbTab)
-                colnewIndex = colIndex
-
-                For c = 0 To columns.Length - 1
-                    ' Fields beyond the last column are dropped.
-                    If colnewIndex > (DataGridView1.ColumnCount - 1) Then Exit For
-                    ' Pasting stops at the last grid row. No rows are added for extra clipboard
-                    ' lines.
-                    If rowIndex > (DataGridView1.Rows.Count - 1) Then Exit Sub
-
-                    Dim cell As DataGridViewCell = DataGridView1(colnewIndex, rowIndex)
-                    vis = DataGridView1.Columns(colnewIndex).Visible
-
-                    ' Column 2 is the tariff code column. Its pasted field is consumed but never
-                    ' written, so the header value stays. Pasting "S, T, D" at column 1 puts S in
-                    ' the scheme, skips T and puts D in the description.
-                    If colnewIndex = 2 Then
-                        vis = False
-                        c += 1
-                    End If
-
-                    If vis = True Then
-                        cell.Value = columns(c).TrimStart
-                    Else
-                        ' A hidden column does not consume a pasted field, so the same field goes
-                        ' to the next visible column.
-                        c -= 1
-                    End If
-
-                    cell = Nothing
-                    colnewIndex += 1
-                Next
-
-                rowIndex += 1
-                bsTariff.EndEdit()
-                DataGridView1.EndEdit()
-            End If
-        Next
-
         Try
+            Dim copiedtext As String = Clipboard.GetText()
+
+            ' A String argument is converted to its first character here, so rows split on the
+            ' carriage return alone and every row after the first keeps a leading line feed, which
+            ' TrimStart removes from the first pasted value.
+            Dim rows() As String = copiedtext.Split(Environment.NewLine)
+            Dim rowIndex As Integer = DataGridView1.SelectedCells(0).RowIndex
+            Dim colIndex As Integer = DataGridView1.SelectedCells(0).ColumnIndex
+
+            Dim columns() As String = Nothing
+            Dim vis As String = ""
+            Dim colnewIndex As Integer = 0
+
+            For r = 0 To rows.Length - 1
+                If rows(r) <> "" Then
+                    columns = rows(r).Split(vbTab)
+                    colnewIndex = colIndex
+
+                    For c = 0 To columns.Length - 1
+                        ' Fields beyond the last column are dropped.
+                        If colnewIndex > (DataGridView1.ColumnCount - 1) Then Exit For
+                        ' Pasting stops at the last grid row. No rows are added for extra clipboard
+                        ' lines.
+                        If rowIndex > (DataGridView1.Rows.Count - 1) Then Exit Sub
+
+                        Dim cell As DataGridViewCell = DataGridView1(colnewIndex, rowIndex)
+                        vis = DataGridView1.Columns(colnewIndex).Visible
+
+                        ' Column 2 is the tariff code column. Its pasted field is consumed but never
+                        ' written, so the header value stays. Pasting "S, T, D" at column 1 puts S in
+                        ' the scheme, skips T and puts D in the description.
+                        If colnewIndex = 2 Then
+                            vis = False
+                            c += 1
+                        End If
+
+                        If vis = True Then
+                            cell.Value = columns(c).TrimStart
+                        Else
+                            ' A hidden column does not consume a pasted field, so the same field goes
+                            ' to the next visible column.
+                            c -= 1
+                        End If
+
+                        cell = Nothing
+                        colnewIndex += 1
+                    Next
+
+                    rowIndex += 1
+                    bsTariff.EndEdit()
+                    DataGridView1.EndEdit()
+                End If
+            Next
+
         Catch ex As Exception
             MsgBox("An paste error ocurred with the following message: " + ex.Message.ToUpper + ex.StackTrace)
         End Try
@@ -127,10 +126,10 @@ Public Class frmTariffAdd
     'Saving  records via Save builtin save button on controls column
     Private Sub ts_Save_Click(sender As Object, e As EventArgs) Handles ts_Save.Click
 
-        ' CheckErrors reads ErrorText as it stands before Validate and EndEdit run.
-        Dim Errors As Boolean = CheckErrors()
+        ' CheckErrors reads ErrorText once Validate has checked the current row.
         Me.Validate()
         Me.bsTariff.EndEdit()
+        Dim Errors As Boolean = CheckErrors()
 
         If Errors = True Then
             MsgBox("Record has errors - Can not be saved at this time")

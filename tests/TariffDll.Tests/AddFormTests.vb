@@ -92,6 +92,30 @@ Public Class AddFormTests
     End Sub
 
     <Fact>
+    Public Sub EnteringTheGridAgainAddsNoRowWhileTheCurrentRowHasErrors()
+        Harness.Reset(renvatro:=Disciplines)
+        Dim count As Integer
+        Harness.OnUi(Sub()
+                         Dim f As frmTariffAdd = Open()
+                         For i As Integer = 1 To 2
+                             Part(Of TextBox)(f, "TextBox2").Focus()
+                             Grid(f).Focus()
+                         Next
+                         count = Part(Of BindingSource)(f, "bsTariff").Count
+                     End Sub)
+        Assert.Equal(1, count)
+    End Sub
+
+    <Fact>
+    Public Sub SaveRecordRightAfterAnIncompleteRowChecksItFirst()
+        Harness.Reset(renvatro:=Disciplines)
+        Dim messages As New List(Of String)
+        Harness.OnUi(Sub() Click(Open(), "ts_Save"), messages)
+        Assert.Equal({"Record has errors - Can not be saved at this time"}, messages)
+        Assert.Empty(SavedCodes())
+    End Sub
+
+    <Fact>
     Public Sub SaveRecordWritesCompleteRows()
         Harness.Reset(renvatro:=Disciplines)
         Dim messages As New List(Of String)
@@ -178,12 +202,11 @@ Public Class AddFormTests
                          Grid(f)("DataGridViewTextBoxColumn5", 0).Value = 5
                          Grid(f)("DataGridViewTextBoxColumn9", 0).Value = "Y"
                          Click(f, "ts_AddNew")
-                         ' Amount to Unit Flag of the first row, with the hidden amounts between them. Copy
-                         ' copies only while a row is selected, so the grid's content is put on the clipboard
-                         ' as Copy puts it.
+                         ' Amount to Unit Flag of the first row, with the hidden amounts between them.
+                         Clipboard.Clear()
                          Grid(f).CurrentCell = Grid(f)("DataGridViewTextBoxColumn5", 0)
                          Grid(f)("DataGridViewTextBoxColumn9", 0).Selected = True
-                         Clipboard.SetDataObject(Grid(f).GetClipboardContent())
+                         Click(f, "cmiCopy")
                          Grid(f).CurrentCell = Grid(f)("DataGridViewTextBoxColumn5", 1)
                          ClickCell(Grid(f), Grid(f).CurrentCell.ColumnIndex, 1, MouseButtons.Right)
                          Click(f, "cmiPaste")
@@ -229,6 +252,14 @@ Public Class AddFormTests
         Dim rows As String() = Paste("five" & vbTab & "A", 10, {"DataGridViewTextBoxColumn5", "DataGridViewTextBoxColumn9"}, messages)
         Assert.Equal("|A", rows(0))
         Assert.StartsWith("Ooops......  ", Assert.Single(messages))
+        ' With no cell selected (the current cell ctrl-clicked away), Paste has no cell to start from.
+        messages.Clear()
+        Harness.OnUi(Sub()
+                         Dim f As frmTariffAdd = Open()
+                         Grid(f).ClearSelection()
+                         Click(f, "cmiPaste")
+                     End Sub, messages)
+        Assert.StartsWith("An paste error ocurred with the following message: ", Assert.Single(messages))
     End Sub
 
 End Class
