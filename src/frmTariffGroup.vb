@@ -26,9 +26,12 @@ Public Class frmTariffGroup
                 cmd.Parameters.AddWithValue("@Type_Basic", TblTariffGroupBindingSource.Current.item("Type_Basic").ToString)
                 cmd.Parameters.AddWithValue("@tTariffCode", str)
                 conEMED.Open()
-                cmd.ExecuteNonQuery()
-                toolStripStatusLabel1.Text = "Record " & str & " modified and saved"
-                conEMED.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                    toolStripStatusLabel1.Text = "Record " & str & " modified and saved"
+                Finally
+                    conEMED.Close()
+                End Try
 
             End If
         End If
