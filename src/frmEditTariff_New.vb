@@ -4,7 +4,7 @@ Public Class frmEditTariff_New
     Public xStartDate As String
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' This is set before saving, so the caller gets OK even when the update fails.
+        ' This is set before saving; a failed update sets Cancel, so the caller does not take it as saved.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Try
             Me.Validate()
@@ -12,6 +12,7 @@ Public Class frmEditTariff_New
             Me.TblTariffTableAdapter.Update(Me.DsTariff_1.tblTariff)
         Catch ex As Exception
             MsgBox("There was a problem updating the database - " & vbCrLf & ex.Message)
+            Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         End Try
         Me.Close()
 

@@ -70,12 +70,12 @@ Public Class EditFormTests
     End Sub
 
     <Fact>
-    Public Sub AFailedSaveIsReportedAndStillReturnsOk()
+    Public Sub AFailedSaveIsReportedAndReturnsCancel()
         Harness.Reset(renvatro:=Tariff)
         Dim messages As New List(Of String)
         ' Mono's binding writes an emptied box as "", not NULL, so the save is broken here with a charge
         ' flag longer than its one character.
-        Assert.Equal(DialogResult.OK, Edit("2024-01-01", "YES", "OK_Button", messages, Nothing, "TextBox8"))
+        Assert.Equal(DialogResult.Cancel, Edit("2024-01-01", "YES", "OK_Button", messages, Nothing, "TextBox8"))
         Assert.StartsWith("There was a problem updating the database", Assert.Single(messages))
         Assert.Equal("Consultation", SavedDescription())
     End Sub
