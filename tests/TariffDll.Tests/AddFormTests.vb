@@ -247,7 +247,7 @@ Public Class AddFormTests
     End Sub
 
     <Fact>
-    Public Sub APastedFieldThatItsColumnRefusesIsReportedAndThePasteGoesOn()
+    Public Sub APastedFieldThatItsColumnRefusesAndAPasteWithNoSelectedCellAreReported()
         Dim messages As New List(Of String)
         Dim rows As String() = Paste("five" & vbTab & "A", 10, {"DataGridViewTextBoxColumn5", "DataGridViewTextBoxColumn9"}, messages)
         Assert.Equal("|A", rows(0))
