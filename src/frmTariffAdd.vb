@@ -72,7 +72,7 @@ Public Class frmTariffAdd
             Dim colIndex As Integer = DataGridView1.SelectedCells(0).ColumnIndex
 
             Dim columns() As String = Nothing
-            Dim vis As String = ""
+            Dim vis As Boolean
             Dim colnewIndex As Integer = 0
 
             For r = 0 To rows.Length - 1
@@ -90,10 +90,10 @@ Public Class frmTariffAdd
                         Dim cell As DataGridViewCell = DataGridView1(colnewIndex, rowIndex)
                         vis = DataGridView1.Columns(colnewIndex).Visible
 
-                        ' Column 2 is the tariff code column. Its pasted field is consumed but never
-                        ' written, so the header value stays. Pasting "S, T, D" at column 1 puts S in
-                        ' the scheme, skips T and puts D in the description.
-                        If colnewIndex = 2 Then
+                        ' The tariff code column's pasted field is consumed but never written, so the
+                        ' header value stays. Pasting "S, T, D" at the scheme column puts S in the
+                        ' scheme, skips T and puts D in the description.
+                        If colnewIndex = dgv_Tariff.Index Then
                             vis = False
                             c += 1
                         End If
@@ -106,7 +106,6 @@ Public Class frmTariffAdd
                             c -= 1
                         End If
 
-                        cell = Nothing
                         colnewIndex += 1
                     Next
 
@@ -143,11 +142,6 @@ Public Class frmTariffAdd
 
     'validation 
     Private Sub DataGridView1_RowValidating(sender As Object, e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView1.RowValidating
-
-        Dim grid As DataGridView = sender
-        Dim rowstate As DataRowState
-
-        rowstate = bsTariff.Current.row.rowstate
 
         ' The hidden amount columns are set to 0 so they are not counted as empty below.
         bsTariff.Current.row.item("nSADAAmt") = 0

@@ -38,12 +38,9 @@ Public Class frmTariffGroup
     End Sub
 
     Private Sub DataGridView1_CellValidating(sender As Object, e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
-        Dim line As DataGridView = CType(sender, DataGridView)
         Dim cell As DataGridViewCell = Me.DataGridView1.CurrentCell
-        Dim row As DataGridViewRow = Me.DataGridView1.CurrentRow
-        ' Indexes 2 and 3 are Type_Procedure and Type_Basic in designer order; reordering columns
-        ' by the user changes display order only.
-        If cell.ColumnIndex = 2 Or cell.ColumnIndex = 3 Then
+        ' Reordering columns by the user changes display order only, not a column's Index.
+        If cell.ColumnIndex = tb_Procedure.Index Or cell.ColumnIndex = tb_Basic.Index Then
             Dim s As String = Me.DataGridView1.CurrentCell.EditedFormattedValue.ToString
             ' An empty entry skips the check and is accepted.
             If Not String.IsNullOrEmpty(s) Then
